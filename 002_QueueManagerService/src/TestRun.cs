@@ -1,0 +1,25 @@
+using System.Configuration;
+
+namespace QueueManager.Service
+{
+	static class TestRun
+	{
+		
+		public static void Main()
+		{
+
+			var queueMonitor = new QueueMonitor();
+			// GetSection returns null when no "queues" section is declared, and the loop below
+			// then throws.
+			var queues = (QueueSection)(ConfigurationManager.GetSection("queues"));
+			
+			foreach (QueueSetting setting in queues.Queues)
+			{
+				queueMonitor.ProcessQueue(setting);
+			}
+			
+		}
+		
+	}
+	
+}
