@@ -1,5 +1,20 @@
 [System.CodeDom.Compiler.GeneratedCodeAttribute("CrmSvcUtil", "5.0.9690.2727")]
 [System.Runtime.Serialization.DataContractAttribute()]
+public enum IncidentOriginCode
+{
+
+	[System.Runtime.Serialization.EnumMemberAttribute()]
+	Phone = 1,
+
+	[System.Runtime.Serialization.EnumMemberAttribute()]
+	Email = 2,
+
+	[System.Runtime.Serialization.EnumMemberAttribute()]
+	Web = 3,
+}
+
+[System.CodeDom.Compiler.GeneratedCodeAttribute("CrmSvcUtil", "5.0.9690.2727")]
+[System.Runtime.Serialization.DataContractAttribute()]
 public enum LeadPreferredContactMethodCode
 {
 

@@ -7,6 +7,7 @@ using System.Security.Cryptography;
 using System.Text.RegularExpressions;
 using Microsoft.Crm.Sdk.Samples;
 using Microsoft.Xrm.Sdk;
+using Config;
 using QueueManager.Helper;
 using QueueManager.Helper.Crm;
 using QueueManager.Helper.vo;
@@ -672,6 +673,27 @@ namespace QueueManager.Service
         }
 
         /// <summary>
+        /// Checks the 'temp' queue for old emails and removes them, on a connection of its own
+        /// </summary>
+        public void ProcessTempQueue(QueueSetting queueSettings)
+        {
+            try
+            {
+                var csh = new CustomCrmServiceHelper();
+                var configuration = csh.GetServerConfiguration();
+                using (var serviceProxy = ServerConnection.GetOrganizationProxy(configuration))
+                {
+                    serviceProxy.EnableProxyTypes();
+                    ProcessTempQueue((IOrganizationService) serviceProxy, queueSettings);
+                }
+            }
+            catch (Exception ex)
+            {
+                LogHelper.Log("Unhandled exception occurred in ProcessTempQueue", ex, LogHelper.LogType.Error);
+            }
+        }
+
+        /// <summary>
         /// Checks the 'temp' queue for old emails and removes them
         /// </summary>
         public void ProcessTempQueue(IOrganizationService service, QueueSetting queueSettings)
@@ -704,8 +726,8 @@ namespace QueueManager.Service
             {
                 try
                 {
-                    //Delete the email
-                    helper.Delete(queueItem.ObjectId.Id);
+                    //Remove the queue item; the email itself stays in CRM
+                    helper.Delete(queueItem.Id);
                 }
                 catch (Exception ex)
                 {

@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Configuration;
+using Config;
 using System.Collections;
 
 namespace QueueManager.Service

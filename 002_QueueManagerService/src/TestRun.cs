@@ -1,4 +1,5 @@
 using System.Configuration;
+using Config;
 
 namespace QueueManager.Service
 {

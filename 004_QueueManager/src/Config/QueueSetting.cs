@@ -51,6 +51,29 @@ namespace Config
         private const string UpdateCaseTitleProperty = "updatecasetitle";
         private const string RouteEmailsFromExchangeProperty = "routeemailsfromexchange";
         private const string GetEmailHeadersFromExchangeProperty = "getemailheadersfromexchange";
+        private const string TempQueueIDProperty = "tempqueueid";
+        private const string TempQueueAgeProperty = "tempqueueage";
+        private const string IntervalProperty = "interval";
+        private const string SendVerificationMailProperty = "sendverificationmail";
+        private const string VerificationMailUrlProperty = "verificationmail-url";
+        private const string VerificationMailFromProperty = "verificationmail-from";
+        private const string VerificationMailSubjectProperty = "verificationmail-subject";
+        private const string VerificationMailTemplateProperty = "verificationmail-template";
+        private const string VerificationMailBccProperty = "verificationmail-bcc";
+        private const string VerificationMailUseHtmlProperty = "verificationmail-usehtml";
+        private const string ResolveParentProperty = "resolveparent";
+        private const string ResolveParentNotifyProperty = "resolveparent-notify";
+        private const string ResolveParentFromProperty = "resolveparent-from";
+        private const string ParentAccountMissingProperty = "parentaccountmissing";
+        private const string IgnoreListProperty = "ignorelist";
+        private const string MoveIgnoredProperty = "moveignored";
+        private const string AllowOnlyToProperty = "allowonlyto";
+        private const string AllowOnlyToReplyProperty = "allowonlytoreply";
+        private const string AllowOnlyToSubjectProperty = "allowonlyto-subject";
+        private const string AllowOnlyToTemplateProperty = "allowonlyto-template";
+        private const string AllowOnlyToNotifyProperty = "allowonlyto-notify";
+        private const string AllowOnlyToFromProperty = "allowonlyto-from";
+        private const string AllowOnlyToUseHtmlProperty = "allowonlyto-usehtml";
         
         public QueueSetting()
         {
@@ -351,6 +374,182 @@ namespace Config
         {
             get { return (bool)base[GetEmailHeadersFromExchangeProperty]; }
             set { base[GetEmailHeadersFromExchangeProperty] = value; }
+        }
+
+        /// <summary>
+        /// The same queueid attribute as QueueID, under the name that the queue monitor reads.
+        /// </summary>
+        public string QueueId
+        {
+            get { return QueueID; }
+            set { QueueID = value; }
+        }
+
+        [ConfigurationProperty(TempQueueIDProperty, IsRequired = false)]
+        public string TempQueueId
+        {
+            get { return (string)base[TempQueueIDProperty]; }
+            set { base[TempQueueIDProperty] = value; }
+        }
+
+        /// <summary>
+        /// Hours an e-mail stays in the temp queue before it is removed; below 1 nothing is removed.
+        /// </summary>
+        [ConfigurationProperty(TempQueueAgeProperty, DefaultValue = 0, IsRequired = false)]
+        public int TempQueueAge
+        {
+            get { return (int)base[TempQueueAgeProperty]; }
+            set { base[TempQueueAgeProperty] = value; }
+        }
+
+        /// <summary>
+        /// Seconds between two runs of this queue in the service.
+        /// </summary>
+        [ConfigurationProperty(IntervalProperty, DefaultValue = 60, IsRequired = false)]
+        public int Interval
+        {
+            get { return (int)base[IntervalProperty]; }
+            set { base[IntervalProperty] = value; }
+        }
+
+        [ConfigurationProperty(SendVerificationMailProperty, DefaultValue = false, IsRequired = false)]
+        public bool SendVerificationMail
+        {
+            get { return (bool)base[SendVerificationMailProperty]; }
+            set { base[SendVerificationMailProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailUrlProperty, IsRequired = false)]
+        public string VerificationMailUrl
+        {
+            get { return (string)base[VerificationMailUrlProperty]; }
+            set { base[VerificationMailUrlProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailFromProperty, IsRequired = false)]
+        public string VerificationMailFrom
+        {
+            get { return (string)base[VerificationMailFromProperty]; }
+            set { base[VerificationMailFromProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailSubjectProperty, IsRequired = false)]
+        public string VerificationMailSubject
+        {
+            get { return (string)base[VerificationMailSubjectProperty]; }
+            set { base[VerificationMailSubjectProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailTemplateProperty, IsRequired = false)]
+        public string VerificationMailTemplate
+        {
+            get { return (string)base[VerificationMailTemplateProperty]; }
+            set { base[VerificationMailTemplateProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailBccProperty, IsRequired = false)]
+        public string VerificationMailBcc
+        {
+            get { return (string)base[VerificationMailBccProperty]; }
+            set { base[VerificationMailBccProperty] = value; }
+        }
+
+        [ConfigurationProperty(VerificationMailUseHtmlProperty, DefaultValue = true, IsRequired = false)]
+        public bool VerificationMailUseHtml
+        {
+            get { return (bool)base[VerificationMailUseHtmlProperty]; }
+            set { base[VerificationMailUseHtmlProperty] = value; }
+        }
+
+        [ConfigurationProperty(ResolveParentProperty, DefaultValue = false, IsRequired = false)]
+        public bool ResolveParent
+        {
+            get { return (bool)base[ResolveParentProperty]; }
+            set { base[ResolveParentProperty] = value; }
+        }
+
+        [ConfigurationProperty(ResolveParentNotifyProperty, IsRequired = false)]
+        public string ResolveParentNotify
+        {
+            get { return (string)base[ResolveParentNotifyProperty]; }
+            set { base[ResolveParentNotifyProperty] = value; }
+        }
+
+        [ConfigurationProperty(ResolveParentFromProperty, IsRequired = false)]
+        public string ResolveParentFrom
+        {
+            get { return (string)base[ResolveParentFromProperty]; }
+            set { base[ResolveParentFromProperty] = value; }
+        }
+
+        [ConfigurationProperty(ParentAccountMissingProperty, DefaultValue = false, IsRequired = false)]
+        public bool ParentAccountMissing
+        {
+            get { return (bool)base[ParentAccountMissingProperty]; }
+            set { base[ParentAccountMissingProperty] = value; }
+        }
+
+        [ConfigurationProperty(IgnoreListProperty, IsRequired = false)]
+        public string IgnoreList
+        {
+            get { return (string)base[IgnoreListProperty]; }
+            set { base[IgnoreListProperty] = value; }
+        }
+
+        [ConfigurationProperty(MoveIgnoredProperty, DefaultValue = false, IsRequired = false)]
+        public bool MoveIgnored
+        {
+            get { return (bool)base[MoveIgnoredProperty]; }
+            set { base[MoveIgnoredProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToProperty, DefaultValue = false, IsRequired = false)]
+        public bool AllowOnlyTo
+        {
+            get { return (bool)base[AllowOnlyToProperty]; }
+            set { base[AllowOnlyToProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToReplyProperty, DefaultValue = false, IsRequired = false)]
+        public bool AllowOnlyToReply
+        {
+            get { return (bool)base[AllowOnlyToReplyProperty]; }
+            set { base[AllowOnlyToReplyProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToSubjectProperty, IsRequired = false)]
+        public string AllowOnlyToSubject
+        {
+            get { return (string)base[AllowOnlyToSubjectProperty]; }
+            set { base[AllowOnlyToSubjectProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToTemplateProperty, IsRequired = false)]
+        public string AllowOnlyToTemplate
+        {
+            get { return (string)base[AllowOnlyToTemplateProperty]; }
+            set { base[AllowOnlyToTemplateProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToNotifyProperty, IsRequired = false)]
+        public string AllowOnlyToNotify
+        {
+            get { return (string)base[AllowOnlyToNotifyProperty]; }
+            set { base[AllowOnlyToNotifyProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToFromProperty, IsRequired = false)]
+        public string AllowOnlyToFrom
+        {
+            get { return (string)base[AllowOnlyToFromProperty]; }
+            set { base[AllowOnlyToFromProperty] = value; }
+        }
+
+        [ConfigurationProperty(AllowOnlyToUseHtmlProperty, DefaultValue = true, IsRequired = false)]
+        public bool AllowOnlyToUseHtml
+        {
+            get { return (bool)base[AllowOnlyToUseHtmlProperty]; }
+            set { base[AllowOnlyToUseHtmlProperty] = value; }
         }
 
     }

@@ -11,7 +11,7 @@ using Microsoft.Xrm.Sdk;
 using Microsoft.Xrm.Sdk.Client;
 using Microsoft.Xrm.Sdk.Messages;
 using Microsoft.Xrm.Sdk.Query;
-using PartType = QueueManager.Helper.NameResolver.PartType;
+using PartType = QueueManager.Helper.PartType;
 using QueueManager.Helper.vo;
 using Microsoft.Crm.Sdk.Messages;
 using System.Net.Mail;

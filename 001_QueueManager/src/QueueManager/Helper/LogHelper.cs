@@ -13,7 +13,8 @@ namespace QueueManager.Helper
       {
         Information,
         Warning,
-        Exception
+        Exception,
+        Error = Exception
       }
 
       public static void Log(string Message, Exception Ex, LogType Type)
