@@ -277,7 +277,8 @@ namespace Microsoft.Crm.Sdk.Samples
                 Type type = typeof(AttributeMetadata).Assembly.GetType(
                     "Microsoft.Xrm.Sdk.Metadata." + (string)element.Attribute("type") + "AttributeMetadata", true, true);
                 var attribute = (AttributeMetadata)Activator.CreateInstance(type);
-                foreach (XAttribute property in element.Attributes().Where(a => a.Name != "type"))
+                attribute.LogicalName = (string)element.Attribute("name");
+                foreach (XAttribute property in element.Attributes().Where(a => a.Name != "type" && a.Name != "name"))
                 {
                     PropertyInfo info = type.GetProperty(property.Name.LocalName,
                         BindingFlags.Public | BindingFlags.Instance | BindingFlags.IgnoreCase);
