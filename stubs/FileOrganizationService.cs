@@ -155,8 +155,8 @@ namespace Microsoft.Crm.Sdk.Samples
             if (expression == null) throw Fault("Only QueryExpression is supported.");
 
             IEnumerable<Entity> rows = _records.Where(record => record.LogicalName == expression.EntityName
-                && Matches(record, expression.Criteria)
-                && expression.LinkEntities.All(link => Joined(record, link)));
+                && Join(new Dictionary<string, Entity> { { "", record } }, record, expression.LinkEntities)
+                    .Any(row => Matches(row, expression.Criteria)));
             int? top = expression.TopCount;
             if (top == null && expression.PageInfo != null && expression.PageInfo.Count > 0)
                 top = expression.PageInfo.Count;
@@ -168,21 +168,33 @@ namespace Microsoft.Crm.Sdk.Samples
             };
         }
 
-        private bool Joined(Entity record, LinkEntity link)
+        /// <summary>
+        /// The rows that a record makes with its inner-joined linked entities: each row names the
+        /// record "" and every linked record by its alias.
+        /// </summary>
+        private IEnumerable<Dictionary<string, Entity>> Join(Dictionary<string, Entity> row, Entity from,
+            IEnumerable<LinkEntity> links)
         {
-            if (link.JoinOperator != JoinOperator.Inner) return true;
-            object from = Plain(Value(record, link.LinkFromAttributeName));
-            return _records.Any(other => other.LogicalName == link.LinkToEntityName
-                && from != null && Compare(from, Value(other, link.LinkToAttributeName)) == 0
-                && Matches(other, link.LinkCriteria)
-                && link.LinkEntities.All(inner => Joined(other, inner)));
+            IEnumerable<Dictionary<string, Entity>> rows = new[] { row };
+            foreach (LinkEntity link in links)
+            {
+                if (link.JoinOperator != JoinOperator.Inner) throw Fault("Only inner joins are supported.");
+                object value = Plain(Value(from, link.LinkFromAttributeName));
+                IEnumerable<Entity> linked = _records.Where(other => other.LogicalName == link.LinkToEntityName
+                    && value != null && Compare(value, Value(other, link.LinkToAttributeName)) == 0
+                    && Matches(new Dictionary<string, Entity> { { "", other } }, link.LinkCriteria));
+                rows = rows.SelectMany(r => linked.SelectMany(other => Join(
+                    new Dictionary<string, Entity>(r) { { link.EntityAlias ?? link.LinkToEntityName, other } },
+                    other, link.LinkEntities))).ToList();
+            }
+            return rows;
         }
 
-        private bool Matches(Entity record, FilterExpression filter)
+        private bool Matches(Dictionary<string, Entity> row, FilterExpression filter)
         {
             if (filter == null) return true;
-            IEnumerable<bool> results = filter.Conditions.Select(condition => Matches(record, condition))
-                .Concat(filter.Filters.Select(inner => Matches(record, inner)));
+            IEnumerable<bool> results = filter.Conditions.Select(condition => Matches(row[condition.EntityName ?? ""], condition))
+                .Concat(filter.Filters.Select(inner => Matches(row, inner)));
             return filter.FilterOperator == LogicalOperator.Or ? results.Any(result => result) || !results.Any()
                 : results.All(result => result);
         }

@@ -33,6 +33,7 @@ namespace QueueManager.Tests
         public SmtpListener(int port)
         {
             _listener = new TcpListener(IPAddress.Loopback, port);
+            _listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, true);
             _listener.Start();
             new Thread(Accept) { IsBackground = true }.Start();
         }

@@ -19,6 +19,11 @@ namespace QueueManager.Tests
         public const string SupportTempQueue = "00000000-0000-0000-0000-0000000000c2";
         public const string SalesQueue = "00000000-0000-0000-0000-0000000000c3";
         public const string SalesTempQueue = "00000000-0000-0000-0000-0000000000c4";
+        public const string Owner = "00000000-0000-0000-0000-0000000000b1";
+        public const string Acme = "00000000-0000-0000-0000-0000000000d1";
+        public const string John = "00000000-0000-0000-0000-0000000000e1";
+        public const string Mary = "00000000-0000-0000-0000-0000000000e2";
+        public const string OpenCase = "00000000-0000-0000-0000-0000000000f1";
 
         public readonly string Folder;
         public readonly SmtpListener Smtp = new SmtpListener(2526);
@@ -68,6 +73,46 @@ namespace QueueManager.Tests
             XDocument document = XDocument.Load(OrganizationFile);
             edit(document.Root);
             document.Save(OrganizationFile);
+        }
+
+        /// <summary>Leaves only the given e-mails in the queues.</summary>
+        public void Keep(params string[] emailIds)
+        {
+            Edit(root => root.Elements("record")
+                .Where(r => (string)r.Attribute("entity") == "queueitem" && !emailIds.Any(id => Value(r, "objectid").EndsWith(id)))
+                .Remove());
+        }
+
+        /// <summary>Sets an attribute of a record, as a plain string when no type is given.</summary>
+        public void Set(string entity, string id, string attribute, string value, string type = null, string target = null)
+        {
+            Edit(root =>
+            {
+                XElement record = root.Elements("record")
+                    .Single(r => (string)r.Attribute("entity") == entity && ((string)r.Attribute("id")).EndsWith(id));
+                record.Elements("attribute").Where(a => (string)a.Attribute("name") == attribute).Remove();
+                var element = new XElement("attribute", new XAttribute("name", attribute), value);
+                if (type != null) element.Add(new XAttribute("type", type));
+                if (target != null) element.Add(new XAttribute("entity", target));
+                record.Add(element);
+            });
+        }
+
+        /// <summary>Sets the one party of an e-mail's from, to or cc; a null entity leaves it unresolved.</summary>
+        public void SetParty(string emailId, string field, string address, string entity = null, string id = null)
+        {
+            var party = new XElement("party", new XAttribute("entity", "activityparty"),
+                new XElement("attribute", new XAttribute("name", "addressused"), address));
+            if (entity != null)
+                party.Add(new XElement("attribute", new XAttribute("name", "partyid"), new XAttribute("type", "reference"),
+                    new XAttribute("entity", entity), id));
+            Edit(root =>
+            {
+                XElement record = root.Elements("record")
+                    .Single(r => (string)r.Attribute("entity") == "email" && ((string)r.Attribute("id")).EndsWith(emailId));
+                record.Elements("attribute").Where(a => (string)a.Attribute("name") == field).Remove();
+                record.Add(new XElement("attribute", new XAttribute("name", field), new XAttribute("type", "parties"), party));
+            });
         }
 
         public void Dispose()
