@@ -2,6 +2,12 @@ Namespace QueueManager.Service
 <System.ComponentModel.RunInstaller(True)> Partial Class ProjectInstaller
     Inherits System.Configuration.Install.Installer
 
+    Public Sub New()
+        MyBase.New()
+        'This call is required by the Component Designer.
+        InitializeComponent()
+    End Sub
+
     'Installer1 overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
