@@ -64,6 +64,7 @@ namespace Microsoft.Crm.Sdk.Samples
         public Guid Create(Entity entity)
         {
             Guid id = entity.Id == Guid.Empty ? Guid.NewGuid() : entity.Id;
+            CheckReferences(entity);
             if (Find(entity.LogicalName, id, false) != null)
                 throw Fault(string.Format("A {0} with id {1} already exists.", entity.LogicalName, id));
 
@@ -85,6 +86,7 @@ namespace Microsoft.Crm.Sdk.Samples
         public void Update(Entity entity)
         {
             Entity record = Find(entity.LogicalName, entity.Id, true);
+            CheckReferences(entity);
             foreach (KeyValuePair<string, object> attribute in entity.Attributes)
                 record[attribute.Key] = CopyValue(attribute.Value, false);
         }
@@ -365,6 +367,13 @@ namespace Microsoft.Crm.Sdk.Samples
             if (record == null && required)
                 throw Fault(string.Format("{0} With Id = {1} Does Not Exist", entityName, id));
             return record;
+        }
+
+        private static void CheckReferences(Entity entity)
+        {
+            foreach (KeyValuePair<string, object> attribute in entity.Attributes)
+                if (attribute.Value is EntityReference && string.IsNullOrEmpty(((EntityReference)attribute.Value).LogicalName))
+                    throw Fault(string.Format("The reference {0} names no entity.", attribute.Key));
         }
 
         private static string PrimaryIdAttribute(string entityName)
