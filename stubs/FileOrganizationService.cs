@@ -142,7 +142,10 @@ namespace Microsoft.Crm.Sdk.Samples
                 throw Fault(string.Format("The relationship {0} is not supported.", relationship.SchemaName));
             Entity email = Find(entityName, entityId, true);
             foreach (EntityReference incident in relatedEntities)
-                email["regardingobjectid"] = new EntityReference(incident.LogicalName, Find(incident.LogicalName, incident.Id, true).Id);
+            {
+                Find(incident.LogicalName, incident.Id, true);
+                email["regardingobjectid"] = new EntityReference(incident.LogicalName, incident.Id);
+            }
         }
 
         public void Disassociate(string entityName, Guid entityId, Relationship relationship,
@@ -324,8 +327,7 @@ namespace Microsoft.Crm.Sdk.Samples
                 item["objectid"] = new EntityReference(target.LogicalName, target.Id);
                 item["objecttypecode"] = new OptionSetValue(target.LogicalName == "email" ? 4202 : 0);
                 item["title"] = target.GetAttributeValue<string>("subject");
-                item.Id = Create(item);
-                item = Find("queueitem", item.Id, true);
+                item = Find("queueitem", Create(item), true);
             }
             item["queueid"] = new EntityReference("queue", request.DestinationQueueId);
             item["enteredon"] = DateTime.UtcNow;

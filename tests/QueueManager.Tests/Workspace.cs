@@ -86,16 +86,10 @@ namespace QueueManager.Tests
         /// <summary>Sets an attribute of a record, as a plain string when no type is given.</summary>
         public void Set(string entity, string id, string attribute, string value, string type = null, string target = null)
         {
-            Edit(root =>
-            {
-                XElement record = root.Elements("record")
-                    .Single(r => (string)r.Attribute("entity") == entity && ((string)r.Attribute("id")).EndsWith(id));
-                record.Elements("attribute").Where(a => (string)a.Attribute("name") == attribute).Remove();
-                var element = new XElement("attribute", new XAttribute("name", attribute), value);
-                if (type != null) element.Add(new XAttribute("type", type));
-                if (target != null) element.Add(new XAttribute("entity", target));
-                record.Add(element);
-            });
+            var element = new XElement("attribute", new XAttribute("name", attribute), value);
+            if (type != null) element.Add(new XAttribute("type", type));
+            if (target != null) element.Add(new XAttribute("entity", target));
+            Replace(entity, id, element);
         }
 
         /// <summary>Sets the one party of an e-mail's from, to or cc; a null entity leaves it unresolved.</summary>
@@ -106,12 +100,18 @@ namespace QueueManager.Tests
             if (entity != null)
                 party.Add(new XElement("attribute", new XAttribute("name", "partyid"), new XAttribute("type", "reference"),
                     new XAttribute("entity", entity), id));
+            Replace("email", emailId, new XElement("attribute", new XAttribute("name", field), new XAttribute("type", "parties"), party));
+        }
+
+        /// <summary>Puts an attribute element in place of the record's attribute of the same name.</summary>
+        private void Replace(string entity, string id, XElement attribute)
+        {
             Edit(root =>
             {
                 XElement record = root.Elements("record")
-                    .Single(r => (string)r.Attribute("entity") == "email" && ((string)r.Attribute("id")).EndsWith(emailId));
-                record.Elements("attribute").Where(a => (string)a.Attribute("name") == field).Remove();
-                record.Add(new XElement("attribute", new XAttribute("name", field), new XAttribute("type", "parties"), party));
+                    .Single(r => (string)r.Attribute("entity") == entity && ((string)r.Attribute("id")).EndsWith(id));
+                record.Elements("attribute").Where(a => (string)a.Attribute("name") == (string)attribute.Attribute("name")).Remove();
+                record.Add(attribute);
             });
         }
 
