@@ -17,7 +17,7 @@ namespace QueueManager.Tests
         [InlineData("John Ronald Tolkien <jrr@acme.com>", "John", "Ronald")]
         [InlineData("Madonna <m@acme.com>", "Madonna", null)]
         [InlineData("peter.parker@acme.com", "Peter", "Parker")]
-        [InlineData("<peter.parker@acme.com>", "<Peter", "Parker")]
+        [InlineData("<peter.parker@acme.com>", "Peter", "Parker")]
         [InlineData("info@acme.com", "", "Info")]
         public void ResolveNamesTakesTheDisplayNameBeforeTheAddress(string name, string firstName, string lastName)
         {
@@ -40,13 +40,16 @@ namespace QueueManager.Tests
             Assert.Equal(expected, _helper.GetPartFromEMail(address, part));
         }
 
-        [Fact]
-        public void CleanHtmlDropsHeadScriptStyleAndTagsAndKeepsTheLines()
+        [Theory]
+        [InlineData("<html><head><title>t</title></head>\n<style>p {color:red}</style><script>alert(1)</script>" +
+                    "<body><p>Hello &amp; welcome,</p><table><tr><td>a</td><td>b</td></tr></table>line<br>next &lt;x&gt; &copy;</body></html>",
+                    " \rHello welcome,\r\ta\tbline\rnext <x> (c)")]
+        [InlineData("<style>p {}</style>Dear John,<script>x()</script> the printer<style>td {}</style> works.<script>y()</script>",
+                    "Dear John, the printer works.")]
+        [InlineData("Dear&nbsp;John,<br>the&nbsp;printer&NBSP;works.", "Dear John,\rthe printer works.")]
+        public void CleanHtmlDropsHeadScriptStyleAndTagsAndKeepsTheLines(string html, string text)
         {
-            string html = "<html><head><title>t</title></head>\n<style>p {color:red}</style><script>alert(1)</script>" +
-                          "<body><p>Hello &amp; welcome,</p><table><tr><td>a</td><td>b</td></tr></table>line<br>next &lt;x&gt; &copy;</body></html>";
-
-            Assert.Equal(" \rHello welcome,\r\ta\tbline\rnext <x> (c)", _helper.CleanHtml(html));
+            Assert.Equal(text, _helper.CleanHtml(html));
         }
     }
 }

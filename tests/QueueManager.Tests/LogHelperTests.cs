@@ -1,6 +1,7 @@
 using System;
 using System.IO;
 using System.Linq;
+using System.Web.Services.Protocols;
 using QueueManager.Helper;
 using Xunit;
 
@@ -8,12 +9,16 @@ namespace QueueManager.Tests
 {
     public class LogHelperTests
     {
-        [Fact]
-        public void AnErrorGoesToTheLogFileTheEventLogAndTheErrorRecipient()
+        [Theory]
+        [InlineData(false)]
+        [InlineData(true)]
+        public void AnErrorGoesToTheLogFileTheEventLogAndTheErrorRecipient(bool soapFaultWithoutDetail)
         {
             using (var workspace = new Workspace())
             {
-                LogHelper.Log("Could not create case.", new InvalidOperationException("boom"), LogHelper.LogType.Error);
+                LogHelper.Log("Could not create case.", soapFaultWithoutDetail
+                    ? (Exception)new SoapException("boom", SoapException.ClientFaultCode)
+                    : new InvalidOperationException("boom"), LogHelper.LogType.Error);
 
                 string log = File.ReadAllText(Path.Combine(workspace.Folder, "queuemanager.log"));
                 Assert.Contains("Could not create case.", log);

@@ -68,8 +68,8 @@ namespace QueueManager.Helper
             List<Queue> objQueues;
             try
             {
-                // queueTypeCode is never used; every queue owned by ownerId is returned.
-                objQueues = (from q in _svcContext.QueueSet where q.OwnerId.Id == ownerId.Id select q).ToList();
+                objQueues = (from q in _svcContext.QueueSet
+                    where q.OwnerId.Id == ownerId.Id && q.QueueTypeCode.Value == queueTypeCode select q).ToList();
             }
             catch (FaultException<OrganizationServiceFault>)
             {
@@ -601,10 +601,12 @@ namespace QueueManager.Helper
                 result = Regex.Replace(result, "(<head>).*(</head>)", string.Empty, RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"<( )*script([^>])*>", "<script>", RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"(<( )*(/)( )*script( )*>)", "</script>", RegexOptions.IgnoreCase);
-                result = Regex.Replace(result, "(<script>).*(</script>)", string.Empty, RegexOptions.IgnoreCase);
+                // Lazy, so each script or style block goes on its own and the text between two
+                // blocks stays.
+                result = Regex.Replace(result, "(<script>).*?(</script>)", string.Empty, RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"<( )*style([^>])*>", "<style>", RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"(<( )*(/)( )*style( )*>)", "</style>", RegexOptions.IgnoreCase);
-                result = Regex.Replace(result, "(<style>).*(</style>)", string.Empty, RegexOptions.IgnoreCase);
+                result = Regex.Replace(result, "(<style>).*?(</style>)", string.Empty, RegexOptions.IgnoreCase);
                 // A table cell becomes a tab, while rows, divs and paragraphs become two carriage
                 // returns; the doubled returns are collapsed later.
                 result = Regex.Replace(result, @"<( )*td([^>])*>", "\t", RegexOptions.IgnoreCase);
@@ -616,7 +618,7 @@ namespace QueueManager.Helper
                 // Drops every remaining tag; head, script and style blocks must already be gone by
                 // this point or their text would stay in the output.
                 result = Regex.Replace(result, @"<[^>]*>", string.Empty, RegexOptions.IgnoreCase);
-                result = Regex.Replace(result, @" ", " ", RegexOptions.IgnoreCase);
+                result = Regex.Replace(result, @"&nbsp;", " ", RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"&bull;", " * ", RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"&lsaquo;", "<", RegexOptions.IgnoreCase);
                 result = Regex.Replace(result, @"&rsaquo;", ">", RegexOptions.IgnoreCase);
@@ -680,10 +682,9 @@ namespace QueueManager.Helper
             // returns "" when no @ is found.
             if (string.IsNullOrEmpty(records.FirstName))
             {
-                // The whole string, brackets included, goes to GetPartFromEMail, so a "<" before
-                // the @ stays in the local part.
-                records.FirstName = GetPartFromEMail(name, PartType.FirstName);
-                records.LastName = GetPartFromEMail(name, PartType.LastName);
+                // The brackets around a bare address are trimmed before it goes to GetPartFromEMail.
+                records.FirstName = GetPartFromEMail(name.Trim(' ', '<', '>'), PartType.FirstName);
+                records.LastName = GetPartFromEMail(name.Trim(' ', '<', '>'), PartType.LastName);
             }
             return records;
         }
@@ -700,23 +701,24 @@ namespace QueueManager.Helper
         public void SendNetMail(string subject, string body, string sendTo, string sendToBcc, string sendFrom,
             bool html)
         {
-            var message = new MailMessage(sendFrom, sendTo);
+            using (var message = new MailMessage(sendFrom, sendTo))
             // Host, port and credentials come from the application's mail settings in config.
-            var emailClient = new SmtpClient();
+            using (var emailClient = new SmtpClient())
+            {
+                message.Body = body;
+                message.Subject = subject;
+                message.IsBodyHtml = html;
 
-            message.Body = body;
-            message.Subject = subject;
-            message.IsBodyHtml = html;
+                if (!string.IsNullOrEmpty(sendToBcc))
+                    message.Bcc.Add(sendToBcc);
 
-            if (!string.IsNullOrEmpty(sendToBcc))
-                message.Bcc.Add(sendToBcc);
+                // SSL is switched on only when the configured host name contains "gmail"; other
+                // hosts keep the default.
+                if (emailClient.Host.Contains("gmail"))
+                    emailClient.EnableSsl = true;
 
-            // SSL is switched on only when the configured host name contains "gmail"; other hosts
-            // keep the default.
-            if (emailClient.Host.Contains("gmail"))
-                emailClient.EnableSsl = true;
-
-            emailClient.Send(message);
+                emailClient.Send(message);
+            }
         }
 
         public void SendCrmMail(string subject, string body, IncomingEntity sendTo, Guid sendFromId, string fromType,

@@ -33,9 +33,9 @@ namespace QueueManager.Helper
           if (Ex is SoapException)
           {
             strMessage = strMessage + System.Environment.NewLine + System.Environment.NewLine + "Exception: " + System.Environment.NewLine + Ex.Message;
-            // Only SOAP faults add the Detail element text; the inner exception message is not
-            // added for them.
-            strMessage = strMessage + System.Environment.NewLine + System.Environment.NewLine + "Details: " + System.Environment.NewLine + ((SoapException)Ex).Detail.InnerText;
+            // Only SOAP faults add the Detail element text, empty for a fault without one; the
+            // inner exception message is not added for them.
+            strMessage = strMessage + System.Environment.NewLine + System.Environment.NewLine + "Details: " + System.Environment.NewLine + ((SoapException)Ex).Detail?.InnerText;
           }
           else
           {
@@ -48,18 +48,16 @@ namespace QueueManager.Helper
 
         if (ConfigurationManager.AppSettings["logeventlog"] == "true")
         {
-          // Creating an event source needs rights the service account may lack; the write below is
-          // still tried, and its failure is ignored.
-          if (!EventLog.SourceExists("CRMQueueManager"))
+          // Looking for and creating an event source need rights the service account may lack;
+          // the write below is still tried, and its failure is ignored.
+          try
           {
-            try
-            {
+            if (!EventLog.SourceExists("CRMQueueManager"))
               EventLog.CreateEventSource("CRMQueueManager", "Application");
-            }
-            catch (Exception)
-            {
-              //Can't create event log source - Most likely a permissions problem
-            }
+          }
+          catch (Exception)
+          {
+            //Can't find or create event log source - Most likely a permissions problem
           }
 
           try
@@ -135,6 +133,11 @@ namespace QueueManager.Helper
               //Can't create event log source - Most likely a permissions problem
             }
           }
+          finally
+          {
+            message.Dispose();
+            smtp.Dispose();
+          }
 
         }
       }
@@ -199,12 +202,14 @@ namespace QueueManager.Helper
               if (System.IO.File.Exists(strLogFile))
               {
                 System.IO.FileInfo objFInfo = new System.IO.FileInfo(strLogFile);
-                if (objFInfo.Length > 50000)
+                // Renames the current file to its base name plus a minute-level timestamp, e.g.
+                // app.log becomes app201402031530.log; the next append then starts a fresh file
+                // at the configured path. A second rotation in the same minute waits for the next
+                // minute, and the current file goes on growing until then.
+                string strRotated = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(strLogFile),string.Format("{0}{1}{2}", System.IO.Path.GetFileNameWithoutExtension(strLogFile), System.DateTime.Now.ToString("yyyyMMddHHmm"), System.IO.Path.GetExtension(strLogFile)));
+                if (objFInfo.Length > 50000 && !System.IO.File.Exists(strRotated))
                 {                
-                  // Renames the current file to its base name plus a minute-level timestamp, e.g.
-                  // app.log becomes app201402031530.log; the next append then starts a fresh file
-                  // at the configured path.
-                  System.IO.File.Move(strLogFile, System.IO.Path.Combine(System.IO.Path.GetDirectoryName(strLogFile),string.Format("{0}{1}{2}", System.IO.Path.GetFileNameWithoutExtension(strLogFile), System.DateTime.Now.ToString("yyyyMMddHHmm"), System.IO.Path.GetExtension(strLogFile))));
+                  System.IO.File.Move(strLogFile, strRotated);
                 }
               }
               intFileCheck = 0;

@@ -360,6 +360,12 @@ public partial class Queue : Microsoft.Xrm.Sdk.Entity
 	{
 		get { return this.GetAttributeValue<Microsoft.Xrm.Sdk.EntityReference>("ownerid"); }
 	}
+
+	[Microsoft.Xrm.Sdk.AttributeLogicalNameAttribute("queuetypecode")]
+	public Microsoft.Xrm.Sdk.OptionSetValue QueueTypeCode
+	{
+		get { return this.GetAttributeValue<Microsoft.Xrm.Sdk.OptionSetValue>("queuetypecode"); }
+	}
 }
 
 [Microsoft.Xrm.Sdk.Client.EntityLogicalNameAttribute("queueitem")]
