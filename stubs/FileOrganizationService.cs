@@ -300,7 +300,8 @@ namespace Microsoft.Crm.Sdk.Samples
                     PropertyInfo info = type.GetProperty(property.Name.LocalName,
                         BindingFlags.Public | BindingFlags.Instance | BindingFlags.IgnoreCase);
                     Type valueType = Nullable.GetUnderlyingType(info.PropertyType) ?? info.PropertyType;
-                    info.SetValue(attribute, Convert.ChangeType(property.Value, valueType, Invariant));
+                    info.SetValue(attribute, valueType == typeof(string[]) ? property.Value.Split(',')
+                        : Convert.ChangeType(property.Value, valueType, Invariant));
                 }
                 attributes.Add(attribute);
             }
@@ -371,12 +372,31 @@ namespace Microsoft.Crm.Sdk.Samples
             return record;
         }
 
-        private static void CheckReferences(Entity entity)
+        /// <summary>
+        /// Refuses a reference that names no entity, and a value whose type does not fit the
+        /// attribute's type in the file's metadata, as CRM does.
+        /// </summary>
+        private void CheckReferences(Entity entity)
         {
+            XElement metadata = _metadata.FirstOrDefault(element => (string)element.Attribute("entity") == entity.LogicalName);
             foreach (KeyValuePair<string, object> attribute in entity.Attributes)
+            {
                 if (attribute.Value is EntityReference && string.IsNullOrEmpty(((EntityReference)attribute.Value).LogicalName))
                     throw Fault(string.Format("The reference {0} names no entity.", attribute.Key));
+                string attributeType = metadata == null ? null : metadata.Elements("attribute")
+                    .Where(a => (string)a.Attribute("name") == attribute.Key).Select(a => (string)a.Attribute("type")).FirstOrDefault();
+                Type valueType;
+                if (attribute.Value != null && attributeType != null && ValueTypes.TryGetValue(attributeType, out valueType)
+                    && !valueType.IsInstanceOfType(attribute.Value))
+                    throw Fault(string.Format("Incorrect type of attribute value {0} for {1}.", attribute.Value.GetType(), attribute.Key));
+            }
         }
+
+        private static readonly Dictionary<string, Type> ValueTypes = new Dictionary<string, Type>(StringComparer.OrdinalIgnoreCase)
+        {
+            { "Picklist", typeof(OptionSetValue) }, { "State", typeof(OptionSetValue) }, { "Status", typeof(OptionSetValue) },
+            { "Money", typeof(Money) }, { "Lookup", typeof(EntityReference) }
+        };
 
         private static string PrimaryIdAttribute(string entityName)
         {

@@ -46,108 +46,118 @@ namespace QueueManager.Service
                     //retrieve all pending items in the specified queue
                     foreach (var item in queueItems)
                     {
-                        LogHelper.Output(string.Empty, false);
-                        var email = helper.GetEmail(item.ObjectId.Id, item.Title);
-                        // Items rejected here are already routed, associated, deleted or simply
-                        // left in the queue by ContinueProcessEmail.
-                        if (!ContinueProcessEmail(queueSettings, queue, service, email, item)) continue;
-
-                        IncomingEntity entity = GetIncomingEntity(service, queueSettings, email);
-
-                        if (entity != null)
+                        try
                         {
-                            // Only these three types open a case at once. An empty type means an
-                            // unknown sender, who gets verification or a new contact. The type
-                            // "other" falls through and leaves the item in the queue.
-                            if (entity.EntityLogicalName == "contact" ||
-                                entity.EntityLogicalName == "account" ||
-                                entity.EntityLogicalName == "systemuser")
+                            LogHelper.Output(string.Empty, false);
+                            var email = helper.GetEmail(item.ObjectId.Id, item.Title);
+                            // Items rejected here are already routed, associated, deleted or simply
+                            // left in the queue by ContinueProcessEmail.
+                            if (!ContinueProcessEmail(queueSettings, queue, service, email, item)) continue;
+
+                            IncomingEntity entity = GetIncomingEntity(service, queueSettings, email);
+
+                            if (entity != null)
                             {
-                                CreateCase(service, entity, email, queueSettings, queue);
-                                // The queue item is deleted even if CreateCase failed, because
-                                // CreateCase logs its exceptions and does not rethrow them.
-                                helper.DeleteQueueItem(item);
-                            }
-                            else
-                            {
-                                if (String.IsNullOrEmpty(entity.EntityLogicalName))
+                                // Only these three types open a case at once. An empty type means an
+                                // unknown sender, who gets verification or a new contact. The type
+                                // "other" falls through and leaves the item in the queue.
+                                if (entity.EntityLogicalName == "contact" ||
+                                    entity.EntityLogicalName == "account" ||
+                                    entity.EntityLogicalName == "systemuser")
                                 {
-                                    if (queueSettings.SendVerificationMail)
+                                    CreateCase(service, entity, email, queueSettings, queue);
+                                    // The queue item is deleted even if CreateCase failed, because
+                                    // CreateCase logs its exceptions and does not rethrow them.
+                                    helper.DeleteQueueItem(item);
+                                }
+                                else
+                                {
+                                    if (String.IsNullOrEmpty(entity.EntityLogicalName))
                                     {
-                                        LogHelper.Output("Sending verification e-mail...");
-                                        //move incoming mail to temp queue until verification of sender
-                                        helper.RouteEMail(email, new Guid(queueSettings.QueueId), new Guid(queueSettings.TempQueueId));
-                                        var token = CreateVerificationToken();
+                                        if (queueSettings.SendVerificationMail)
+                                        {
+                                            LogHelper.Output("Sending verification e-mail...");
+                                            //move incoming mail to temp queue until verification of sender
+                                            helper.RouteEMail(email, new Guid(queueSettings.QueueId), new Guid(queueSettings.TempQueueId));
+                                            var token = CreateVerificationToken();
 
-                                        //attache case tracking number to incoming mail, that will be filled on after verification
-                                        helper.AddTrackingTokenToEmail(email, token);
+                                            //attache case tracking number to incoming mail, that will be filled on after verification
+                                            helper.AddTrackingTokenToEmail(email, token);
                                       
-                                        string url = string.Format("{0}?key={1}&s={2}&t={3}", 
-                                            queueSettings.VerificationMailUrl, token, queueSettings.TempQueueId.ToLower(), queueSettings.QueueId.ToLower());
+                                            string url = string.Format("{0}?key={1}&s={2}&t={3}", 
+                                                queueSettings.VerificationMailUrl, token, queueSettings.TempQueueId.ToLower(), queueSettings.QueueId.ToLower());
 
-                                        SystemUser user = helper.GetSystemUser(queue.OwnerId.Id);
-                                        // "*" means the queue owner's internal address is used
-                                        // instead of a configured sender.
-                                        string from = Convert.ToString(queueSettings.VerificationMailFrom == "*"
-                                            ? user.InternalEMailAddress
-                                            : queueSettings.VerificationMailFrom);
+                                            SystemUser user = helper.GetSystemUser(queue.OwnerId.Id);
+                                            // "*" means the queue owner's internal address is used
+                                            // instead of a configured sender.
+                                            string from = Convert.ToString(queueSettings.VerificationMailFrom == "*"
+                                                ? user.InternalEMailAddress
+                                                : queueSettings.VerificationMailFrom);
 
-                                        helper.SendNetMail(
-                                            queueSettings.VerificationMailSubject,
-                                            File.ReadAllText(queueSettings.VerificationMailTemplate).Replace("{url}", url),
-                                            email.From.First().AddressUsed, queueSettings.VerificationMailBcc, from,
-                                            queueSettings.VerificationMailUseHtml);
+                                            helper.SendNetMail(
+                                                queueSettings.VerificationMailSubject,
+                                                File.ReadAllText(queueSettings.VerificationMailTemplate).Replace("{url}", url),
+                                                email.From.First().AddressUsed, queueSettings.VerificationMailBcc, from,
+                                                queueSettings.VerificationMailUseHtml);
 
-                                        LogHelper.Output("Verification e-mail sent.");
-                                    }
-                                    else if (queueSettings.CreateContact)
-                                    {
-                                        LogHelper.Output("Automatically creating contact...");
-                                        var objContact = new Contact();
-                                        // SubmittedBy is preferred for name resolution. The sender
-                                        // address is used when SubmittedBy is empty.
-                                        var name = helper.ResolveNames(String.IsNullOrEmpty(email.SubmittedBy)
-                                            ? email.From.First().AddressUsed
-                                            : email.SubmittedBy);
-                                        objContact.FirstName = name.FirstName;
-                                        objContact.LastName = name.LastName;
-                                        objContact.EMailAddress1 = email.From.First().AddressUsed;
-
-                                        if (queueSettings.ResolveParent)
-                                        {
-                                            helper.ResolveParentAccount(objContact, email.From.First().AddressUsed,
-                                                queueSettings.ResolveParentNotify,
-                                                queueSettings.ResolveParentFrom);
+                                            LogHelper.Output("Verification e-mail sent.");
                                         }
-
-                                        Guid contactId = helper.Create(objContact);
-
-                                        LogHelper.Output("Contact '{0}' created.", name.FirstName + " " + name.LastName);
-
-                                        //Attach new contact to case instead of email
-                                        entity = new IncomingEntity
-                                                     {
-                                                         FirstName = objContact.FirstName,
-                                                         LastName = objContact.LastName,
-                                                         Id = contactId,
-                                                         EntityLogicalName = "contact"
-                                                     };
-
-                                        // If no customer can be set because the parent account is
-                                        // missing, the new contact itself becomes the case
-                                        // customer. The case is still created.
-                                        if (!SetCaseCustomer(objContact, entity, queueSettings))
+                                        else if (queueSettings.CreateContact)
                                         {
-                                            entity.CaseEntityId = contactId; //Set case customer to contact
-                                            entity.CaseEntityType = "contact";
+                                            LogHelper.Output("Automatically creating contact...");
+                                            var objContact = new Contact();
+                                            // SubmittedBy is preferred for name resolution. The sender
+                                            // address is used when SubmittedBy is empty.
+                                            var name = helper.ResolveNames(String.IsNullOrEmpty(email.SubmittedBy)
+                                                ? email.From.First().AddressUsed
+                                                : email.SubmittedBy);
+                                            objContact.FirstName = name.FirstName;
+                                            objContact.LastName = name.LastName;
+                                            objContact.EMailAddress1 = email.From.First().AddressUsed;
+
+                                            if (queueSettings.ResolveParent)
+                                            {
+                                                helper.ResolveParentAccount(objContact, email.From.First().AddressUsed,
+                                                    queueSettings.ResolveParentNotify,
+                                                    queueSettings.ResolveParentFrom);
+                                            }
+
+                                            Guid contactId = helper.Create(objContact);
+
+                                            LogHelper.Output("Contact '{0}' created.", name.FirstName + " " + name.LastName);
+
+                                            //Attach new contact to case instead of email
+                                            entity = new IncomingEntity
+                                                         {
+                                                             FirstName = objContact.FirstName,
+                                                             LastName = objContact.LastName,
+                                                             Id = contactId,
+                                                             EntityLogicalName = "contact"
+                                                         };
+
+                                            // If no customer can be set because the parent account is
+                                            // missing, the new contact itself becomes the case
+                                            // customer. The case is still created.
+                                            if (!SetCaseCustomer(objContact, entity, queueSettings))
+                                            {
+                                                entity.CaseEntityId = contactId; //Set case customer to contact
+                                                entity.CaseEntityType = "contact";
+                                            }
+
+                                            CreateCase(service, entity, email, queueSettings, queue);
+
+                                            helper.DeleteQueueItem(item);
                                         }
-
-                                        CreateCase(service, entity, email, queueSettings, queue);
-
-                                        helper.DeleteQueueItem(item);
                                     }
                                 }
                             }
+                        }
+                        catch (Exception ex)
+                        {
+                            // One failing item is logged and left where it is; the items after it
+                            // are still processed.
+                            LogHelper.Log(string.Format("Could not process queue item '{0}'.", item.Title), ex,
+                                LogHelper.LogType.Error);
                         }
                     }
                 }
@@ -199,13 +209,15 @@ namespace QueueManager.Service
                     if (contact.ContactId.HasValue) entity.Id = contact.ContactId.Value;
                     entity.EntityLogicalName = "contact";
 
-                    // Here a failed SetCaseCustomer leaves the entity with an empty CaseEntityType
-                    // while EntityLogicalName stays "contact". The caller still goes on to
-                    // CreateCase with that customer reference.
+                    // As for a resolved contact, a failed SetCaseCustomer returns null, so the
+                    // caller skips the email and leaves it in the queue.
                     if (!SetCaseCustomer(contact, entity, queueSettings))
+                    {
                         LogHelper.Log(
                             string.Format("Customer with e-mail address '{0}' is missing a parent account and no case will be created for the incoming e-mail.", 
                             email.From.First().AddressUsed), null, LogHelper.LogType.Warning);
+                        entity = null;
+                    }
 
                     if(colContact.Count > 1)
                         LogHelper.Log(
@@ -597,7 +609,7 @@ namespace QueueManager.Service
                             objCase.Attributes.Add(arrProperty[0], double.Parse(arrProperty[1]));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Money: //3
-                            objCase.Attributes.Add(arrProperty[0], decimal.Parse(arrProperty[1]));
+                            objCase.Attributes.Add(arrProperty[0], new Money(decimal.Parse(arrProperty[1])));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.DateTime: //2
                             objCase.Attributes.Add(arrProperty[0], DateTime.Parse(arrProperty[1]));
@@ -609,18 +621,19 @@ namespace QueueManager.Service
                             objCase.Attributes.Add(arrProperty[0], Boolean.Parse(arrProperty[1]));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.State: //13
-                            objCase.Attributes.Add(arrProperty[0], int.Parse(arrProperty[1]));
+                            objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Status: //12
-                            // Status values are added as the raw string, unlike State and
-                            // Picklist, which are parsed as int.
-                            objCase.Attributes.Add(arrProperty[0], arrProperty[1]);
+                            // State, Status and Picklist values are all option set values.
+                            objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Picklist: //11
-                            objCase.Attributes.Add(arrProperty[0], int.Parse(arrProperty[1]));
+                            objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Lookup: //6
-                            objCase.Attributes.Add(arrProperty[0], new Guid(arrProperty[1]));
+                            // The reference names the lookup's first target entity.
+                            objCase.Attributes.Add(arrProperty[0], new EntityReference(
+                                ((Microsoft.Xrm.Sdk.Metadata.LookupAttributeMetadata)objAttribute).Targets[0], new Guid(arrProperty[1])));
                             break;
                         default:
                             LogHelper.Log(string.Format("Dynamic property definition incorrect: {0}", strValue), null, LogHelper.LogType.Warning);
@@ -766,12 +779,19 @@ namespace QueueManager.Service
                 if (_objParser == null) _objParser = new Regex(@"{#\S*#}", RegexOptions.IgnoreCase);
                 // Matches are taken once from the text after the fixed placeholders are replaced.
                 // A {#name#} placeholder is replaced only when the case holds that attribute;
-                // otherwise it stays in the output as written.
+                // otherwise it stays in the output as written. An option set shows its number, an
+                // amount its value and a reference its name, or its id when it has none.
                 foreach (Match strPlaceholder in _objParser.Matches(strParsed))
                 {
                     var strAttribute = strPlaceholder.Value.Replace("{#", "").Replace("#}", "");
                     if (incident.Attributes.ContainsKey(strAttribute))
-                        strParsed = strParsed.Replace(strPlaceholder.Value, incident[strAttribute].ToString());
+                    {
+                        object objValue = incident[strAttribute];
+                        if (objValue is OptionSetValue) objValue = ((OptionSetValue)objValue).Value;
+                        if (objValue is Money) objValue = ((Money)objValue).Value;
+                        if (objValue is EntityReference) objValue = ((EntityReference)objValue).Name ?? ((EntityReference)objValue).Id.ToString();
+                        strParsed = strParsed.Replace(strPlaceholder.Value, objValue.ToString());
+                    }
                 }
 
                 return strParsed;

@@ -75,13 +75,15 @@ namespace QueueManager.Tests
         [InlineData("contact", John, true, false, Acme)]
         [InlineData("account", Acme, true, false, Acme)]
         [InlineData("systemuser", Owner, false, false, John)]
+        [InlineData(null, Mary, true, false, null)]
         public void TheSenderDecidesTheCustomer(string entity, string id, bool mapCaseToAccount, bool parentAccountMissing,
             string customer)
         {
             using (var workspace = new Workspace())
             {
                 workspace.Keep("101");
-                workspace.SetParty("101", "from", "john.smith@acme.com", entity, id);
+                // An unresolved sender (no entity) is matched to a contact by its address.
+                workspace.SetParty("101", "from", id == Mary ? "mary.jones@home.example.net" : "john.smith@acme.com", entity, id);
                 QueueSetting settings = Support();
                 settings.MapCaseToAccount = mapCaseToAccount;
                 settings.ParentAccountMissing = parentAccountMissing;
@@ -96,6 +98,24 @@ namespace QueueManager.Tests
                 }
                 else
                     Assert.Equal(customer, Value(NewCase(workspace), "customerid"));
+            }
+        }
+
+        [Fact]
+        public void AnEmailThatFailsIsLeftInTheQueueAndTheNextOnesAreProcessed()
+        {
+            using (var workspace = new Workspace())
+            {
+                workspace.Keep("101", "103");
+                workspace.Edit(root => root.Elements("record").Single(r => r.Attribute("id").Value.EndsWith("101"))
+                    .Elements("attribute").Single(a => (string)a.Attribute("name") == "from").Remove());
+
+                new QueueMonitor().ProcessQueue(Support());
+
+                Assert.Equal(SupportQueue, workspace.QueueOf("101"));
+                Assert.Equal("Still cannot log in (CAS-01000-AB12)", Value(NewCase(workspace), "title"));
+                Assert.Null(workspace.QueueOf("103"));
+                Assert.Contains("The printer is broken", workspace.Smtp.To("errors@example.com").Data);
             }
         }
 
@@ -332,7 +352,7 @@ namespace QueueManager.Tests
                 settings.UpdateCaseDescription = true;
                 settings.SetResponsibleContact = true;
                 settings.CaseAttributes = "prioritycode#2|new_seats#12|new_estimatedhours#1.5|new_ordervalue#99.95|" +
-                                          "followupby#2027-01-31|new_onsite#true|new_externalid#" + Acme;
+                                          "followupby#2027-01-31|new_onsite#true|new_externalid#" + Acme + "|statuscode#1|new_partnerid#" + Acme;
 
                 new QueueMonitor().ProcessQueue(settings);
 
@@ -340,8 +360,10 @@ namespace QueueManager.Tests
                 Assert.Equal(" Hello, the printer", Value(incident, "description").Replace("\n", " "));
                 Assert.Equal(John, Value(incident, "responsiblecontactid"));
                 Func<string, string> type = name => (string)incident.Elements("attribute").Single(a => (string)a.Attribute("name") == name).Attribute("type");
-                Assert.Equal(new[] { "int", "int", "double", "decimal", "datetime", "bool", "guid" },
-                    new[] { "prioritycode", "new_seats", "new_estimatedhours", "new_ordervalue", "followupby", "new_onsite", "new_externalid" }.Select(type));
+                Assert.Equal(new[] { "option", "int", "double", "money", "datetime", "bool", "guid", "option", "reference" },
+                    new[] { "prioritycode", "new_seats", "new_estimatedhours", "new_ordervalue", "followupby", "new_onsite", "new_externalid",
+                        "statuscode", "new_partnerid" }.Select(type));
+                Assert.Equal("account", (string)incident.Elements("attribute").Single(a => (string)a.Attribute("name") == "new_partnerid").Attribute("entity"));
             }
         }
 
