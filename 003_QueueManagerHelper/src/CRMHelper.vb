@@ -52,10 +52,14 @@ Public Class CRMHelper
 
             Dim objLogon As New QueueManager.Helper.Passport.LogonManager
 
-            Dim TicketCRM = objLogon.Logon(ConfigurationManager.AppSettings("username"), _
+            Dim TicketCRM As String
+            Try
+                TicketCRM = objLogon.Logon(ConfigurationManager.AppSettings("username"), _
                                            ConfigurationManager.AppSettings("password"), _
                                            "crm.dynamics.com", objPRes.Policy, "Production")
-            objLogon.Dispose()
+            Finally
+                objLogon.Dispose()
+            End Try
 
             ' The ticket is requested for the configured organization. The response also supplies
             ' the service URL used below.
@@ -321,19 +325,20 @@ Public Class CRMHelper
             strTemp = Regex.Replace(strTemp, "( )+", " ")
 
             ' Opening and closing tags are normalised before removal so attributes and spaces do
-            ' not block the match. The greedy ".*" removes everything from the first opening tag
-            ' to the last closing tag.
+            ' not block the match. The greedy ".*" removes everything from the first opening head
+            ' tag to the last closing one; the lazy ".*?" removes each script and style block on
+            ' its own.
             strTemp = Regex.Replace(strTemp, "<( )*head([^>])*>", "<head>", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "(<( )*(/)( )*head( )*>)", "</head>", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "(<head>).*(</head>)", String.Empty, RegexOptions.IgnoreCase)
 
             strTemp = Regex.Replace(strTemp, "<( )*script([^>])*>", "<script>", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "(<( )*(/)( )*script( )*>)", "</script>", RegexOptions.IgnoreCase)
-            strTemp = Regex.Replace(strTemp, "(<script>).*(</script>)", String.Empty, RegexOptions.IgnoreCase)
+            strTemp = Regex.Replace(strTemp, "(<script>).*?(</script>)", String.Empty, RegexOptions.IgnoreCase)
 
             strTemp = Regex.Replace(strTemp, "<( )*style([^>])*>", "<style>", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "(<( )*(/)( )*style( )*>)", "</style>", RegexOptions.IgnoreCase)
-            strTemp = Regex.Replace(strTemp, "(<style>).*(</style>)", String.Empty, RegexOptions.IgnoreCase)
+            strTemp = Regex.Replace(strTemp, "(<style>).*?(</style>)", String.Empty, RegexOptions.IgnoreCase)
 
             ' Layout tags must become tabs and breaks before the catch-all below strips every
             ' remaining tag.
@@ -346,7 +351,7 @@ Public Class CRMHelper
 
             strTemp = Regex.Replace(strTemp, "<[^>]*>", String.Empty, RegexOptions.IgnoreCase)
 
-            strTemp = Regex.Replace(strTemp, " ", " ", RegexOptions.IgnoreCase)
+            strTemp = Regex.Replace(strTemp, "&nbsp;", " ", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "&bull;", " * ", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "&lsaquo;", "<", RegexOptions.IgnoreCase)
             strTemp = Regex.Replace(strTemp, "&rsaquo;", ">", RegexOptions.IgnoreCase)
@@ -406,8 +411,8 @@ Public Class CRMHelper
         ' In VB a Nothing string equals "", so this also covers a name that was never set; both
         ' names then come from the address.
         If ResolveNames.FirstName = "" Then
-            ResolveNames.FirstName = GetPartFromEMail(Name, PartType.FirstName)
-            ResolveNames.LastName = GetPartFromEMail(Name, PartType.LastName)
+            ResolveNames.FirstName = GetPartFromEMail(Name.Trim(" "c, "<"c, ">"c), PartType.FirstName)
+            ResolveNames.LastName = GetPartFromEMail(Name.Trim(" "c, "<"c, ">"c), PartType.LastName)
         End If
 
     End Function
@@ -418,18 +423,18 @@ Public Class CRMHelper
     ''' </summary>
     Public Sub SendNetMail(ByVal Subject As String, ByVal Body As String, ByVal SendTo As String, ByVal SendToBcc As String, ByVal SendFrom As String, ByVal Html As Boolean)
 
-        Dim objMail As New MailMessage(SendFrom, SendTo)
-        Dim objClient As New SmtpClient
+        Using objMail As New MailMessage(SendFrom, SendTo), objClient As New SmtpClient
 
-        objMail.Body = Body
-        objMail.Subject = Subject
-        objMail.IsBodyHtml = Html
-        If Not String.IsNullOrEmpty(SendToBcc) Then objMail.Bcc.Add(SendToBcc)
-        ' SSL is switched on only for a host containing "gmail"; other hosts keep the default
-        ' setting.
-        If objClient.Host.Contains("gmail") Then objClient.EnableSsl = True
+            objMail.Body = Body
+            objMail.Subject = Subject
+            objMail.IsBodyHtml = Html
+            If Not String.IsNullOrEmpty(SendToBcc) Then objMail.Bcc.Add(SendToBcc)
+            ' SSL is switched on only for a host containing "gmail"; other hosts keep the default
+            ' setting.
+            If objClient.Host.Contains("gmail") Then objClient.EnableSsl = True
 
-        objClient.Send(objMail)
+            objClient.Send(objMail)
+        End Using
 
     End Sub
 

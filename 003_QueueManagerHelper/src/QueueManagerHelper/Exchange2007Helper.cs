@@ -245,12 +245,12 @@ namespace QueueManagerHelper
                     foreach (Exchange2007.AttachmentInfoResponseMessageType m in response.ResponseMessages.Items)
                     {
                         // If several responses succeed, the last one wins. An attachment whose
-                        // item is not a message fails the cast and throws.
+                        // item is not a message gives null.
                         if (m.ResponseClass == Exchange2007.ResponseClassType.Success)
                         {
 
                             Exchange2007.ItemAttachmentType attachment = m.Attachments[0] as Exchange2007.ItemAttachmentType;
-                            message = (Exchange2007.MessageType)attachment.Item;
+                            message = attachment.Item as Exchange2007.MessageType;
                         }
                     }
                     // Null is returned when no response succeeded.
