@@ -44,6 +44,7 @@ Public Class QueueService
             Dim settings As Config.QueueSection
             Try
                 settings = ConfigurationManager.GetSection("queues")
+                If settings Is Nothing Then Throw New ConfigurationErrorsException("The configuration file has no queues section.")
             Catch ex As Exception
                 LogHelper.Log("Configuration error.", ex, LogHelper.LogType.Error)
                 Exit Sub

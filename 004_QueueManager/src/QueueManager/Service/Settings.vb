@@ -60,9 +60,10 @@ Public Class Settings
         appSection.Settings("lognotifyfrom").Value = txtEventSender.Text
         appSection.Settings("logtofile").Value = txtLogFile.Text
         appSection = Nothing
-        ' Modified writes only changed values to the exe's config file.
-        ' ConfigurationManager.AppSettings in this process keeps its cached old values.
+        ' Modified writes only changed values to the exe's config file; the refresh makes
+        ' ConfigurationManager.AppSettings in this process read them again.
         config.Save(ConfigurationSaveMode.Modified, False)
+        ConfigurationManager.RefreshSection("appSettings")
     End Sub
 
 End Class
