@@ -621,13 +621,9 @@ namespace QueueManager.Service
                             objCase.Attributes.Add(arrProperty[0], Boolean.Parse(arrProperty[1]));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.State: //13
-                            objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
-                            break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Status: //12
-                            // State, Status and Picklist values are all option set values.
-                            objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
-                            break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Picklist: //11
+                            // State, Status and Picklist values are all option set values.
                             objCase.Attributes.Add(arrProperty[0], new OptionSetValue(int.Parse(arrProperty[1])));
                             break;
                         case Microsoft.Xrm.Sdk.Metadata.AttributeTypeCode.Lookup: //6
