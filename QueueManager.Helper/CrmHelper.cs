@@ -84,8 +84,6 @@ namespace QueueManager.Helper
             List<QueueItem> qiList;
             try
             {
-                qiList = new List<QueueItem>();
-
                 // When replies are kept, only emails with no regarding record are returned; emails
                 // already linked to a case are left out.
                 if (!removeRepliesFromQueue)
@@ -474,7 +472,7 @@ namespace QueueManager.Helper
                                         string.Format(
                                             "More than one account was found for contact '{0}'. Accounts found: {1}{2}{3}{4}",
                                             contact.EMailAddress1, Environment.NewLine + Environment.NewLine,
-                                            accountId.ToString(),
+                                            accountId,
                                             Environment.NewLine, existingContact.ParentCustomerId.Name), resolveMailTo,
                                         "", resolveMailFrom, false);
                                 }

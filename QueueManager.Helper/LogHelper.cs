@@ -159,23 +159,23 @@ namespace QueueManager.Helper
         
       public static void Output(string strMessage, bool WriteTime, bool IsException, params string[] args)
       {
-        string Output = null;
+        string strOutput = null;
         string strLogFile = ConfigurationManager.AppSettings["logtofile"];
 
         if(args.Length > 0)
         {
           // With arguments the message is a format string, so braces in it must be escaped; with
           // none it is written as is.
-          Output = string.Format(strMessage, args);
+          strOutput = string.Format(strMessage, args);
         }
         else
         {
-          Output = strMessage;
+          strOutput = strMessage;
         }
 
         if(WriteTime)
         {
-          Output = string.Format("{0} {1}", System.DateTime.Now.ToString("HH:mm:ss"),Output);
+          strOutput = string.Format("{0} {1}", System.DateTime.Now.ToString("HH:mm:ss"),strOutput);
         }
 
         // Console output only when running interactively, as in a console session rather than as a
@@ -185,7 +185,7 @@ namespace QueueManager.Helper
           if (IsException)
             Console.ForegroundColor = ConsoleColor.Red;
 
-          System.Console.WriteLine(Output);
+          System.Console.WriteLine(strOutput);
 
           if (IsException)
             Console.ResetColor();
@@ -215,7 +215,7 @@ namespace QueueManager.Helper
               intFileCheck = 0;
             }
 
-            System.IO.File.AppendAllText(ConfigurationManager.AppSettings["logtofile"], Output + Environment.NewLine);
+            System.IO.File.AppendAllText(strLogFile, strOutput + Environment.NewLine);
           }
           catch(Exception)
           {
