@@ -29,7 +29,7 @@ namespace QueueManager.Service
                 using (var serviceProxy = ServerConnection.GetOrganizationProxy(configuration))
                 {
                     serviceProxy.EnableProxyTypes();
-                    var service = (IOrganizationService) serviceProxy;
+                    IOrganizationService service = serviceProxy;
                     var helper = new CrmHelper(service);
 
                     var queue = helper.GetQueue(new Guid(queueSettings.QueueId));
@@ -90,9 +90,9 @@ namespace QueueManager.Service
                                             SystemUser user = helper.GetSystemUser(queue.OwnerId.Id);
                                             // "*" means the queue owner's internal address is used
                                             // instead of a configured sender.
-                                            string from = Convert.ToString(queueSettings.VerificationMailFrom == "*"
+                                            string from = queueSettings.VerificationMailFrom == "*"
                                                 ? user.InternalEMailAddress
-                                                : queueSettings.VerificationMailFrom);
+                                                : queueSettings.VerificationMailFrom;
 
                                             helper.SendNetMail(
                                                 queueSettings.VerificationMailSubject,
@@ -521,8 +521,8 @@ namespace QueueManager.Service
             string strText = ParseCaseMail(service, File.ReadAllText(queueSettings.CaseNotificationTemplate), incident, entity, email, queue);
             SystemUser objUser = helper.GetSystemUser(queue.OwnerId.Id);
 
-            helper.SendNetMail(strSubject, strText, Convert.ToString(queueSettings.CaseNotificationTo == "*" ? objUser.InternalEMailAddress : queueSettings.CaseNotificationTo), "", 
-                Convert.ToString(queueSettings.CaseNotificationFrom == "*" ? objUser.InternalEMailAddress : queueSettings.CaseNotificationFrom),
+            helper.SendNetMail(strSubject, strText, queueSettings.CaseNotificationTo == "*" ? objUser.InternalEMailAddress : queueSettings.CaseNotificationTo, "", 
+                queueSettings.CaseNotificationFrom == "*" ? objUser.InternalEMailAddress : queueSettings.CaseNotificationFrom,
                 queueSettings.CaseNotificationUseHtml);
 
             LogHelper.Output("Notification sent.");
@@ -693,7 +693,7 @@ namespace QueueManager.Service
                 using (var serviceProxy = ServerConnection.GetOrganizationProxy(configuration))
                 {
                     serviceProxy.EnableProxyTypes();
-                    ProcessTempQueue((IOrganizationService) serviceProxy, queueSettings);
+                    ProcessTempQueue(serviceProxy, queueSettings);
                 }
             }
             catch (Exception ex)
@@ -716,10 +716,8 @@ namespace QueueManager.Service
 
             try
             {
-                var entityService = new ServiceContext(service);
-
-                //Converts the defined age to a negative number of hours
-                var end = DateTime.UtcNow.AddHours((double)(queueSettings.TempQueueAge - queueSettings.TempQueueAge * 2));
+                //Items entered more than the defined age in hours ago
+                var end = DateTime.UtcNow.AddHours(-queueSettings.TempQueueAge);
 
                 queueItems = helper.GetQueueItems(new Guid(queueSettings.TempQueueId), queueSettings.TempQueueId, end);
             }

@@ -16,7 +16,7 @@ namespace QueueManager.Service
 		{
 		}
 		
-		public new T this[int index]
+		public T this[int index]
 		{
 			get { return (T)BaseGet(index); }
 			set

@@ -12,7 +12,7 @@ namespace QueueManager.Service
 			var queueMonitor = new QueueMonitor();
 			// GetSection returns null when no "queues" section is declared, and the loop below
 			// then throws.
-			var queues = (QueueSection)(ConfigurationManager.GetSection("queues"));
+			var queues = (QueueSection)ConfigurationManager.GetSection("queues");
 			
 			foreach (QueueSetting setting in queues.Queues)
 			{
