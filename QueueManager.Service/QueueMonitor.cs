@@ -17,8 +17,8 @@ namespace QueueManager.Service
 {
     public class QueueMonitor
     {
-        private Regex _objRegEx;
-        private Regex _objParser;
+        private Regex _objTicketNumberRegEx;
+        private Regex _objPlaceholderRegEx;
 
         public void ProcessQueue(QueueSetting queueSettings)
         {
@@ -400,10 +400,10 @@ namespace QueueManager.Service
 
         private string GetTicketNumber(IOrganizationService service, QueueSetting queueSettings, Email email)
         {
-            // If building the pattern fails, _objRegEx stays null. The IsMatch call below then
+            // If building the pattern fails, _objTicketNumberRegEx stays null. The IsMatch call below then
             // throws, that is logged, and no ticket number is returned. Construction is tried
             // again on the next email.
-            if (_objRegEx == null)
+            if (_objTicketNumberRegEx == null)
             {
                 try
                 {
@@ -413,7 +413,7 @@ namespace QueueManager.Service
                     // case prefix and unique-specifier length. For example, prefix "CAS" and
                     // length 4 give \bCAS\b-\d+-\b\w{4}\b. The prefix is inserted unescaped, so
                     // regex metacharacters in it change the pattern.
-                    _objRegEx = new Regex(@"\b(0)\b-\d+-\b\w{(1)}\b".Replace("(0)", objOrg.CasePrefix).Replace("(1)", objOrg.UniqueSpecifierLength.Value.ToString()), RegexOptions.IgnoreCase);
+                    _objTicketNumberRegEx = new Regex(@"\b(0)\b-\d+-\b\w{(1)}\b".Replace("(0)", objOrg.CasePrefix).Replace("(1)", objOrg.UniqueSpecifierLength.Value.ToString()), RegexOptions.IgnoreCase);
                 }
                 catch (Exception ex)
                 {
@@ -425,11 +425,11 @@ namespace QueueManager.Service
             {
                 // The subject is checked before the description, so a ticket number in the subject
                 // takes precedence.
-                if (queueSettings.MatchCaseTicketNumber && _objRegEx.IsMatch(email.Subject))
-                    return _objRegEx.Match(email.Subject).Value;
+                if (queueSettings.MatchCaseTicketNumber && _objTicketNumberRegEx.IsMatch(email.Subject))
+                    return _objTicketNumberRegEx.Match(email.Subject).Value;
 
-                if (queueSettings.MatchCaseTicketNumber && _objRegEx.IsMatch(email.Description))
-                    return _objRegEx.Match(email.Description).Value;
+                if (queueSettings.MatchCaseTicketNumber && _objTicketNumberRegEx.IsMatch(email.Description))
+                    return _objTicketNumberRegEx.Match(email.Description).Value;
             }
             catch (Exception ex)
             {
@@ -770,12 +770,12 @@ namespace QueueManager.Service
 
                 
                 //{#attributename#}
-                if (_objParser == null) _objParser = new Regex(@"{#\S*#}", RegexOptions.IgnoreCase);
+                if (_objPlaceholderRegEx == null) _objPlaceholderRegEx = new Regex(@"{#\S*#}", RegexOptions.IgnoreCase);
                 // Matches are taken once from the text after the fixed placeholders are replaced.
                 // A {#name#} placeholder is replaced only when the case holds that attribute;
                 // otherwise it stays in the output as written. An option set shows its number, an
                 // amount its value and a reference its name, or its id when it has none.
-                foreach (Match strPlaceholder in _objParser.Matches(strParsed))
+                foreach (Match strPlaceholder in _objPlaceholderRegEx.Matches(strParsed))
                 {
                     var strAttribute = strPlaceholder.Value.Replace("{#", "").Replace("#}", "");
                     if (incident.Attributes.ContainsKey(strAttribute))
