@@ -584,10 +584,10 @@ namespace QueueManagerHelper
                 // SendToNone means deleting a meeting item sends no cancellation notices.
                 request.SendMeetingCancellations = Exchange2007.CalendarItemCreateOrDeleteOperationType.SendToNone;
 
-                // 8. Execute the Web service call.  
+                // Execute the Web service call.  
                 Exchange2007.DeleteItemResponseType response = _service.DeleteItem(request);
 
-                // 9. Examine the results.  
+                // Examine the results.  
                 Exchange2007.ResponseMessageType[] rmta = response.ResponseMessages.Items;
 
                 // step through responses  
@@ -623,15 +623,15 @@ namespace QueueManagerHelper
 
             try
             {
-                // 3. Create a request to get all folder ids for display name starting with the folderName parameter value.
+                // Create a request for the id of the folder whose display name is the folderName parameter value.
                 Exchange2007.FindFolderType findFolderRequest = BuildGetFolderIdQuery(folderName);
 
-                // 4. Execute the Web service call.
+                // Execute the Web service call.
                 Logger.Write(currentMethodName + "Executing FindFolder request", "Trace", 1);
                 Exchange2007.FindFolderResponseType findFolderResponse = this.Service.FindFolder(findFolderRequest);
                 Logger.Write(currentMethodName + "Returned FindFolder request", "Trace", 1);
 
-                // 5. Examine the results (and handle any errors).
+                // Examine the results (and handle any errors).
                 if (findFolderResponse.ResponseMessages.Items.Length == 0)
                 {
                     return null;
@@ -675,12 +675,12 @@ namespace QueueManagerHelper
 
             try
             {
-                // 1. Create a reference to a distinguished folder.
+                // Create a reference to a distinguished folder.
                 Exchange2007.DistinguishedFolderIdType distinguishedFolderId = new Exchange2007.DistinguishedFolderIdType();
                 // The search starts at the root of the mailbox's message folders.
                 distinguishedFolderId.Id = Exchange2007.DistinguishedFolderIdNameType.msgfolderroot;
 
-                // 2. Create a FindFolder request.
+                // Create a FindFolder request.
                 Exchange2007.FindFolderType findFolderRequest = new Exchange2007.FindFolderType();
                 // A deep traversal finds the folder at any depth under the root.
                 findFolderRequest.Traversal = Exchange2007.FolderQueryTraversalType.Deep;
@@ -866,7 +866,7 @@ namespace QueueManagerHelper
 
             try
             {
-                // 1. Create a request to get all items from Inbox.  
+                // Create a request to get all items from Inbox.  
                 Exchange2007.FindItemType request = new Exchange2007.FindItemType();
 
                 // return all properties
@@ -1114,7 +1114,7 @@ namespace QueueManagerHelper
 
             try
             {
-                // 1. Create a request to get all items from Inbox.  
+                // Create a request to get all items from Inbox.  
                 Exchange2007.FindItemType request = new Exchange2007.FindItemType();
 
                 // return all properties
