@@ -45,10 +45,8 @@ Public Class CRMHelper
             objDisco.Url = ConfigurationManager.AppSettings("crmserviceurl")
 
             Dim objPReq As New RetrievePolicyRequest
-            Dim objPRes As RetrievePolicyResponse = Nothing
-
             ' The logon below needs the policy returned here, so this call has to come first.
-            objPRes = DirectCast(objDisco.Execute(objPReq), RetrievePolicyResponse)
+            Dim objPRes As RetrievePolicyResponse = DirectCast(objDisco.Execute(objPReq), RetrievePolicyResponse)
 
             Dim objLogon As New QueueManager.Helper.Passport.LogonManager
 
@@ -73,18 +71,15 @@ Public Class CRMHelper
             objCRMAuth.AuthenticationType = 1
             objCRMAuth.OrganizationName = ConfigurationManager.AppSettings("organization")
             objCRMAuth.CrmTicket = objCRMTicketResponse.CrmTicket
-            Dim objCAT As Helper.CRM.CrmAuthenticationToken = objCRMAuth
 
             _objCrm = New Helper.CRM.CrmService
             ' On this path the service address comes from discovery, not from "crmserviceurl".
             _objCrm.Url = objCRMTicketResponse.OrganizationDetail.CrmServiceUrl
-            _objCrm.CrmAuthenticationTokenValue = objCAT
+            _objCrm.CrmAuthenticationTokenValue = objCRMAuth
         Else
             Dim objCRMAuth As New Helper.CRM.CrmAuthenticationToken
             objCRMAuth.AuthenticationType = 0
             objCRMAuth.OrganizationName = ConfigurationManager.AppSettings("organization")
-
-            Dim objCAT As Helper.CRM.CrmAuthenticationToken = objCRMAuth
 
             _objCrm = New Helper.CRM.CrmService
             ' Sends the domain credentials with the first request instead of waiting for a
@@ -96,7 +91,7 @@ Public Class CRMHelper
 
             _objCrm.Url = ConfigurationManager.AppSettings("crmserviceurl")
 
-            _objCrm.CrmAuthenticationTokenValue = objCAT
+            _objCrm.CrmAuthenticationTokenValue = objCRMAuth
 
         End If
 
