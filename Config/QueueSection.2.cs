@@ -5,7 +5,6 @@ using System.Collections;
 
 namespace Config
 {
-      // Define a custom section.
       public class QueueSection : ConfigurationSection
       {
             /// <summary>

@@ -572,7 +572,6 @@ namespace Config
     	protected ConfigurationElementCollection(IComparer comparer) : base(comparer)
     	{
     	}
-        //2. Add an Add method:
         public void Add(T settings)
         {
            // Uses the collection's duplicate rule. In the default add/remove/clear map, adding a
@@ -580,13 +579,11 @@ namespace Config
            BaseAdd(settings);
         }
 
-        //3. Add a Clear method:
         public void Clear()
         {
             BaseClear();
         }
 
-        //4. Add two Remove methods:
         public void Remove(string name)
         {
             // The lookup goes through the comparer, so the name matches regardless of case.
@@ -600,20 +597,17 @@ namespace Config
             BaseRemove(GetElementKey(settings));
         }
 
-        //5. Add a RemoveAt method:
         public void RemoveAt(int index)
         {
             BaseRemoveAt(index);
         }
 
-        //6. Add an IndexOf method
         public int IndexOf(T settings)
         {
             // Returns -1 when the element is not in the collection.
             return BaseIndexOf(settings);
         }
 
-        //7. Add a BaseAdd method:
         protected override void BaseAdd(int index, ConfigurationElement element)
         {
             base.BaseAdd(index, element);
@@ -621,7 +615,6 @@ namespace Config
     }
 
 
-    //8. Derive a collection class from ConfigurationElementCollection
 
     public sealed class QueueSettingsCollection : ConfigurationElementCollection<QueueSetting>
     {
@@ -633,7 +626,6 @@ namespace Config
         {
         }
 
-        //9. Implement CreateNewElement methods:
         protected override ConfigurationElement CreateNewElement()
         {
             // Called once per queue entry while the section is read.
