@@ -115,11 +115,11 @@ namespace QueueManagerService
             {
                 _queueMonitor.IgnoreWhenSubjectContains = new List<string>();
                 string[] ignoreWords = File.ReadAllLines(ConfigurationManager.AppSettings.Get("ignoresubjectlistlocation"));
-                foreach (string address in ignoreWords)
+                foreach (string word in ignoreWords)
                 {
-                    if (!_queueMonitor.IgnoreWhenSubjectContains.Contains(address.Trim().ToLower()))
+                    if (!_queueMonitor.IgnoreWhenSubjectContains.Contains(word.Trim().ToLower()))
                     {
-                        _queueMonitor.IgnoreWhenSubjectContains.Add(address.Trim().ToLower());
+                        _queueMonitor.IgnoreWhenSubjectContains.Add(word.Trim().ToLower());
                     }
                 }
             }
