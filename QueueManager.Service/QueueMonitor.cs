@@ -400,9 +400,9 @@ namespace QueueManager.Service
 
         private string GetTicketNumber(IOrganizationService service, QueueSetting queueSettings, Email email)
         {
-            // If building the pattern fails, _objTicketNumberRegEx stays null. The IsMatch call below then
-            // throws, that is logged, and no ticket number is returned. Construction is tried
-            // again on the next email.
+            // If building the pattern fails, _objTicketNumberRegEx stays null. The IsMatch call
+            // below then throws, that is logged, and no ticket number is returned. Construction is
+            // tried again on the next email.
             if (_objTicketNumberRegEx == null)
             {
                 try
